@@ -26,6 +26,7 @@ Friend Class DE
     CBSA.Text = ""
 		WageIndex.Text = "0"
     FormRetCD.Text = ""
+    Comorbidities.Text = ""
 		If IsDate(LineDate.Text) = False Then
 			MsgBox("Invalid Line Date - Please correct and resubmit", MsgBoxStyle.Critical, "ESRD PRICERActive.Net Enterprise")
 			Exit Sub
@@ -148,7 +149,9 @@ Friend Class DE
     Text1.Text = Text1.Text & "ESRD Reimb DLL: V" & ESRDPay.Version & vbCrLf & vbCrLf
 
     ' Codes up to 50 label the payment adjustments that were applied. Higher codes are errors, and
-    ' 95 and 100 also echo the provider number.
+    ' 95 and 100 also echo the provider number. After an editor rejection the pricer did not run and
+    ' its code is the previous case's, so it is not shown.
+    If ESRDEdit.returncode = 0 Then
     Select Case ESRDPay.returncode
       Case Is = 3
         Text1.Text = Text1.Text & "w/ Outlier" & vbCrLf
@@ -275,6 +278,7 @@ Friend Class DE
         End If
 
     End Select
+    End If
     Me.Refresh()
     Exit Sub
 
