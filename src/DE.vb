@@ -218,7 +218,7 @@ Friend Class DE
       Case Is = 34
         Text1.Text = Text1.Text & "outlier, training, chronic comorbid" & vbCrLf
 
-      Case Is = 34
+      Case Is = 35
         Text1.Text = Text1.Text & "outlier, training, acute comorbid" & vbCrLf
 
       Case 52

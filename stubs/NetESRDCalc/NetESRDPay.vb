@@ -29,7 +29,7 @@ Public Class NetESRDPay
     ' outlier (O), low volume (L), training (T), low BMI (B); "-" marks a code that names none.
     Private Shared ReadOnly Adjustments As String() = {"", "-", "-", "O", "A", "C", "AO", "CO", "N",
         "NO", "L", "T", "LT", "-", "P", "PT", "PO", "POT", "AOL", "AOLT", "AL", "ALT", "AT", "COL",
-        "COLT", "CL", "CLT", "CT", "OL", "OLT", "NOL", "B", "NL", "OT", "COT"}
+        "COLT", "CL", "CLT", "CT", "OL", "OLT", "NOL", "B", "NL", "OT", "COT", "AOT"}
 
     Public Property ProviderNumber As String
     Public Property age As String
