@@ -432,37 +432,37 @@ Friend Class DE
 		Height.SelectionLength = Len(Height.Text)
 	
 	End Sub
-	Private Sub RUGS2_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)  Handles Weight.Enter
+	Private Sub Weight_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)  Handles Weight.Enter
 	
 		Weight.SelectionStart = 0
 		Weight.SelectionLength = Len(Weight.Text)
 	
 	End Sub
-	Private Sub RUGS3_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)  Handles RevCode.Enter
+	Private Sub RevCode_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)  Handles RevCode.Enter
 	
 		RevCode.SelectionStart = 0
 		RevCode.SelectionLength = Len(RevCode.Text)
 	
 	End Sub
-	Private Sub RUGS4_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)  Handles CondCode.Enter
+	Private Sub CondCode_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)  Handles CondCode.Enter
 	
 		CondCode.SelectionStart = 0
 		CondCode.SelectionLength = Len(CondCode.Text)
 	
 	End Sub
-	Private Sub Units1_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)  Handles Sessions.Enter
+	Private Sub Sessions_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)  Handles Sessions.Enter
 	
 		Sessions.SelectionStart = 0
 		Sessions.SelectionLength = Len(Sessions.Text)
 	
 	End Sub
-	Private Sub Units2_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)  Handles LineDate.Enter
+	Private Sub LineDate_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)  Handles LineDate.Enter
 	
 		LineDate.SelectionStart = 0
 		LineDate.SelectionLength = Len(LineDate.Text)
 	
 	End Sub
-	Private Sub Units3_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OnsetDate.Enter
+	Private Sub OnsetDate_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OnsetDate.Enter
 		OnsetDate.SelectionStart = 0
 		OnsetDate.SelectionLength = Len(OnsetDate.Text)
 	End Sub
@@ -472,7 +472,7 @@ Friend Class DE
 		ThruDate.SelectionLength = Len(ThruDate.Text)
 	
 	End Sub
-	Private Sub Outlier_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)  Handles OutlierAmt.Enter
+	Private Sub OutlierAmt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)  Handles OutlierAmt.Enter
 	
 		OutlierAmt.SelectionStart = 0
 		OutlierAmt.SelectionLength = Len(OutlierAmt.Text)
@@ -484,7 +484,7 @@ Friend Class DE
 		Age.SelectionLength = Len(Age.Text)
 	
 	End Sub
-	Private Sub ipdx_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IPDX.Enter
+	Private Sub IPDX_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IPDX.Enter
 		IPDX.SelectionStart = 0
 		IPDX.SelectionLength = Len(IPDX.Text)
 	End Sub
@@ -524,7 +524,7 @@ Friend Class DE
 		idx0.SelectionStart = 0
 		idx0.SelectionLength = Len(idx0.Text)
 	End Sub
-	Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuitCommand.Click
+	Private Sub QuitCommand_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuitCommand.Click
 
     ' The DLL objects are disposed only when GoodInstance is True, and then End terminates the
     ' process.
