@@ -280,16 +280,11 @@ Friend Class DE
     End Select
     End If
     Me.Refresh()
-    Exit Sub
 
   End Sub
 	      Sub DriverGetOutput()
-    Dim retln As String
-
-    Dim rcount, b1, b2, b3, v2 As Integer
+    Dim rcount, b1, b2 As Integer
     Dim breakstring, substr, v1, p As String
-
-		retln = ""
 
 		' The editor output is read as consecutive 200-character records; record 3, for example,
 		' starts at (3 - 1) * 200 + 1 = 401. The Double quotient is stored in an Integer, so a
@@ -325,7 +320,6 @@ Friend Class DE
               ComorbCount = ComorbCount + 1
               ReDim Preserve Comorb(ComorbCount)
               Comorb(ComorbCount) = p
-              Continue For
             End If
           Next
 
@@ -336,7 +330,6 @@ Friend Class DE
               ComorbCount = ComorbCount + 1
               ReDim Preserve Comorb(ComorbCount)
               Comorb(ComorbCount) = p
-              Continue For
             End If
           Next
         End Select
