@@ -80,11 +80,11 @@ Module Driver1
 
     Sub CreateInstance()
         ' Load Assemblies
-        Dim myESRDRMHT_DLL As Reflection.Assembly = Reflection.Assembly.Load("NetESRDEditor, Version=4.6.11.1, " + _
+        Dim myESRDEditor_DLL As Reflection.Assembly = Reflection.Assembly.Load("NetESRDEditor, Version=4.6.11.1, " + _
                                                                         "Culture=neutral, PublicKeyToken=d8f23abac84cdc06")
 
         ' Create instance of the NetESRDEdit class 
-        ESRDEdit = Activator.CreateInstance(myESRDRMHT_DLL.GetType("NetESRDEditor.NetESRDEdit"))
+        ESRDEdit = Activator.CreateInstance(myESRDEditor_DLL.GetType("NetESRDEditor.NetESRDEdit"))
 
         ' Load user already built assemply
         Dim myESRDCalculateFee_DLL As Reflection.Assembly = Reflection.Assembly.Load("NetESRDCalc, Version=4.6.11.2, " + _
